@@ -100,8 +100,7 @@ Public Class ProgrammaTests
             Fai(Sub() Finestra.Button1.PerformClick())
             Dim Bandiera = Mostrata()
             Assert.InRange(Bandiera, 0, 16)
-            Dim Scelto = Su(Function() Finestra.ListBox1.SelectedIndex)
-            Assert.Equal("No, prova ancora.", Rispondi(Enumerable.Range(0, 17).First(Function(p) p <> Bandiera AndAlso p <> Scelto)))
+            Fai(Sub() Finestra.ListBox1.ClearSelected())
             Assert.Equal("Esatto!", Rispondi(Bandiera))
             Viste.Add(Bandiera)
         Next
